@@ -38,8 +38,8 @@ Public Class ClsMain
 
     ''' <summary>
     ''' Sends the Dyn DNS update of My.Settings.Domin with the external IP and returns the service's
-    ''' reply, e.g. "good 1.2.3.4", "nochg 1.2.3.4" or "badauth". A service that can't be reached
-    ''' throws, as that is no reply.
+    ''' reply, e.g. "good 1.2.3.4", "nochg 1.2.3.4" or "badauth"; "" when the service can't be
+    ''' reached.
     ''' </summary>
     Public Function Updatedns() As String
         Dim Url As String = My.Settings.UpdateAddress & "?hostname=" & Uri.EscapeDataString(My.Settings.Domin) &
@@ -54,6 +54,8 @@ Public Class ClsMain
                 Using Reader As New IO.StreamReader(ex.Response.GetResponseStream())
                     Return Reader.ReadToEnd()
                 End Using
+            Catch ex As WebException
+                Return ""
             End Try
         End Using
     End Function

@@ -53,7 +53,7 @@ Public Class FrmDataBaseName
             Dim SqlQuery As String = ""
             Dim Ds As New DataSet
             Dim S As String = ""
-            ' On any connection or query failure the list stays empty.
+            ' On any connection or query failure the list stays empty and the error is shown.
             CNa = New SqlConnection("Server=" & clsmain.GetRegValue("ServerName") & ";DataBase=;Integrated Security=True;")
             ' Ids 1 to 4 are the system databases, so only user databases are listed.
             SqlQuery = "SELECT name FROM sys.databases d WHERE d.database_id > 4 order by name"
@@ -65,7 +65,7 @@ Public Class FrmDataBaseName
             Next
             DaCn.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -14,9 +14,9 @@ Public Class FrmDynSetting
     End Sub
     Private Sub UpdateData()
         Up = MainCls.Updatedns()
-        ' Only a reply containing "badauth" skips saving; any other reply without "nochg" counts
-        ' as a successful update.
-        If Not Up.Contains("badauth") Then
+        ' Only a "good" or "nochg" reply saves; any other, such as "badauth", "nohost" or "911",
+        ' is a failed update.
+        If Up.StartsWith("good") OrElse Up.StartsWith("nochg") Then
             If Not Up.Contains("nochg") Then
                 MessageBox.Show("تم التحديث بنجاح")
                 TxtAdressLoIp.Text = MainCls.GetIP()

@@ -103,18 +103,29 @@ Public Class ScreensTests
         EvneTor.My.MySettings.Default.Password = "wrong"
         Assert.Equal("فشل التحديث ، مدخلات غير صحيحة", MessageOf(Sub() Click(Frm, "BtnUpdateDyn")))
         Assert.Equal("", EvneTor.My.MySettings.Default.IPAddressOut)
+
+        ' Any reply but good or nochg, such as nohost, saves nothing.
+        EvneTor.My.MySettings.Default.Password = "secret"
+        EvneTor.My.MySettings.Default.Domin = "other.example.org"
+        Assert.Equal("فشل التحديث ، مدخلات غير صحيحة", MessageOf(Sub() Click(Frm, "BtnUpdateDyn")))
+        Assert.Equal("", EvneTor.My.MySettings.Default.IPAddressOut)
         Frm.Close()
     End Sub
 
     <Fact>
-    Public Sub WithoutTheServiceTheExternalIPIsBlankAndNoUpdateIsReported()
+    Public Sub WithoutTheServiceTheExternalIPIsBlankAndTheUpdateFails()
         Dim Settings As EvneTor.My.MySettings = EvneTor.My.MySettings.Default
         Dim Saved As Object() = {Settings("CheckIPAddress"), Settings("UpdateAddress")}
         Settings("CheckIPAddress") = "http://127.0.0.1:1/"
         Settings("UpdateAddress") = "http://127.0.0.1:1/nic/update"
         Try
-            Assert.Equal("", Main.GetIP())
-            Assert.Throws(Of Net.WebException)(Function() Main.Updatedns())
+            Dim Frm As New FrmDynSetting
+            Frm.Show()
+            Assert.Equal("", Frm.Controls("TxtAdressExIp").Text)
+            Settings.UpdateTime = "before"
+            Assert.Equal("فشل التحديث ، مدخلات غير صحيحة", MessageOf(Sub() Click(Frm, "BtnUpdateDyn")))
+            Assert.Equal("before", Settings.UpdateTime)
+            Frm.Close()
         Finally
             Settings("CheckIPAddress") = Saved(0)
             Settings("UpdateAddress") = Saved(1)
