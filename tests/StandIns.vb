@@ -34,8 +34,7 @@ Module StandIns
         Return Text
     End Function
 
-    Function Click(ByVal Frm As Form, ByVal Name As String) As Form
+    Sub Click(ByVal Frm As Form, ByVal Name As String)
         CType(Frm.Controls(Name), Button).PerformClick()
-        Return Frm
-    End Function
+    End Sub
 End Module
