@@ -49,10 +49,9 @@ Public Class FrmDataBaseName
 
     Sub ShowDataBase()
         Try
-            Dim CNa As New SqlConnection
+            Dim CNa As SqlConnection
             Dim SqlQuery As String = ""
             Dim Ds As New DataSet
-            Dim S As String = ""
             ' On any connection or query failure the list stays empty and the error is shown.
             CNa = New SqlConnection("Server=" & clsmain.GetRegValue("ServerName") & ";DataBase=;Integrated Security=True;")
             ' Ids 1 to 4 are the system databases, so only user databases are listed.

@@ -40,10 +40,8 @@ Public Class FrmLoginServer
     Public Function BindDatabaseNames()
         Try
             BindDatabaseNames = True
-            Dim sqlConn As New SqlConnection
-            Dim strsql1 As String = ""
+            Dim sqlConn As SqlConnection
             Dim Ds As New DataSet
-            Dim RecordCount As Integer
             Dim str As String = ""
 
             sqlConn = New SqlConnection("Server=" & Me.TxtNameServer.Text & ";DataBase=;Integrated Security=True;")
