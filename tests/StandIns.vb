@@ -13,8 +13,8 @@ Module StandIns
         If Started Then Return
         EvneTorStubs.Program.Start(IO.Path.Combine(IO.Path.GetDirectoryName(Here), "..", "stubs"))
         Started = True
-        EvneTor.My.MySettings.Default("CheckIPAddress") = "http://127.0.0.1:8245/"
-        EvneTor.My.MySettings.Default("UpdateAddress") = "http://127.0.0.1:8245/nic/update"
+        EvneTor.My.MySettings.Default("CheckIPAddress") = "http://127.0.0.1:" & EvneTorStubs.Program.DynPort & "/"
+        EvneTor.My.MySettings.Default("UpdateAddress") = "http://127.0.0.1:" & EvneTorStubs.Program.DynPort & "/nic/update"
     End Sub
 
     ''' <summary>Runs the action, closes the message box that it shows and returns its text.</summary>
